@@ -40,10 +40,15 @@ static char *read_file(const char *file, size_t *len) {
     return buf;
 }
 
+/* Drops the spaces around the text from *start to *end. */
+static void trim(const char **start, const char **end) {
+    while (*start < *end && isspace((unsigned char)**start)) (*start)++;
+    while (*end > *start && isspace((unsigned char)(*end)[-1])) (*end)--;
+}
+
 /* Does the text from start to end, spaces around it dropped, equal name ignoring case? */
 static int same_name(const char *start, const char *end, const char *name) {
-    while (start < end && isspace((unsigned char)*start)) start++;
-    while (end > start && isspace((unsigned char)end[-1])) end--;
+    trim(&start, &end);
     return (size_t)(end - start) == strlen(name) && strncasecmp(start, name, end - start) == 0;
 }
 
@@ -87,8 +92,7 @@ int GetPrivateProfileStringA(const char *section, const char *key, const char *d
     if (at.line_start >= 0) {
         value = memchr(buf + at.line_start, '=', at.line_end - at.line_start) + 1;
         end = buf + at.line_end;
-        while (value < end && isspace((unsigned char)*value)) value++;
-        while (end > value && isspace((unsigned char)end[-1])) end--;
+        trim(&value, &end);
     }
     int count = 0;
     if (size > 0) {
@@ -106,20 +110,19 @@ int WritePrivateProfileStringA(const char *section, const char *key, const char 
     char *buf = read_file(file, &len);
     struct place at = find_key(buf, len, section, key);
     size_t keep_to = len, resume_at = len;
-    const char *before = len > 0 && buf[len - 1] != '\n' ? "\r\n" : "";
     char *line = malloc(strlen(section) + strlen(key) + strlen(value) + 8);
     if (at.line_start >= 0) {
         keep_to = at.line_start;
         resume_at = at.line_end;
-        before = "";
         sprintf(line, "%s=%s", key, value);
     } else if (at.section_found) {
         keep_to = resume_at = at.insert_at;
-        if (keep_to < len || buf[len - 1] == '\n') before = "";
         sprintf(line, "%s=%s\r\n", key, value);
     } else {
         sprintf(line, "[%s]\r\n%s=%s\r\n", section, key, value);
     }
+    /* Text added at the end of a file whose last line has no line break starts on a new line. */
+    const char *before = keep_to == len && len > 0 && buf[len - 1] != '\n' ? "\r\n" : "";
     char *path = unix_path(file);
     FILE *f = fopen(path, "wb");
     free(path);
