@@ -18,7 +18,7 @@ Public Class Form1
          ByVal lpFileName As String) As Integer
 
     Dim iniFileName As String
-    Dim c As Control = Nothing
+    Dim lastLeftBox As Control = Nothing
     Dim ToolTip1 As ToolTip
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -88,15 +88,15 @@ Public Class Form1
 
     Private Sub Button_Settng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Settng.Click
         Try
-            ' c stays Nothing until some text box has lost focus, so until then the button does
-            ' nothing.
-            If c IsNot Nothing Then
+            ' lastLeftBox stays Nothing until some text box has lost focus, so until then the
+            ' button does nothing.
+            If lastLeftBox IsNot Nothing Then
                 Dim i As String = ComboBox1.Text
                 ' Modifiers always come first, in the fixed order ^ + ! #. For example, Ctrl and
                 ' Alt with Numpad8 gives "^!Numpad8", and with no box checked it gives just
                 ' "Numpad8".
                 Dim cc = BooleanIsText() & i
-                c.Text = cc
+                lastLeftBox.Text = cc
             End If
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
@@ -105,10 +105,10 @@ Public Class Form1
 
     Private Sub Button_Delete_Click(sender As System.Object, e As System.EventArgs) Handles Button_Delete.Click
         Try
-            If c IsNot Nothing Then
+            If lastLeftBox IsNot Nothing Then
                 ' Setting Nothing leaves Text as "", so Save writes an empty value and the key
                 ' stays in the file.
-                c.Text = Nothing
+                lastLeftBox.Text = Nothing
             End If
         Catch ex As Exception
         End Try
@@ -119,9 +119,9 @@ Public Class Form1
         TextBox_semitransparent.Leave, _
         TextBox9.Leave, TextBox8.Leave, TextBox7.Leave, TextBox6.Leave, _
         TextBox5.Leave, TextBox3.Leave, TextBox4.Leave, TextBox2.Leave, TextBox1.Leave
-        ' Leave fires when the Set or Delete button takes focus, so c holds the text box the user
-        ' was editing when those buttons' Click handlers run.
-        c = sender
+        ' Leave fires when the Set or Delete button takes focus, so lastLeftBox holds the text box
+        ' the user was editing when those buttons' Click handlers run.
+        lastLeftBox = sender
     End Sub
 
     ''Checkの状態を成型する
