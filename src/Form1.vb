@@ -91,12 +91,10 @@ Public Class Form1
             ' lastLeftBox stays Nothing until some text box has lost focus, so until then the
             ' button does nothing.
             If lastLeftBox IsNot Nothing Then
-                Dim i As String = ComboBox1.Text
                 ' Modifiers always come first, in the fixed order ^ + ! #. For example, Ctrl and
                 ' Alt with Numpad8 gives "^!Numpad8", and with no box checked it gives just
                 ' "Numpad8".
-                Dim cc = BooleanIsText() & i
-                lastLeftBox.Text = cc
+                lastLeftBox.Text = BooleanIsText() & ComboBox1.Text
             End If
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
