@@ -45,7 +45,7 @@ Partial Class Form1
         Me.CheckBox_Shift = New System.Windows.Forms.CheckBox
         Me.CheckBox_Alt = New System.Windows.Forms.CheckBox
         Me.CheckBox_Win = New System.Windows.Forms.CheckBox
-        Me.Button_Settng = New System.Windows.Forms.Button
+        Me.Button_Setting = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.ComboBox1 = New System.Windows.Forms.ComboBox
         Me.Button_Delete = New System.Windows.Forms.Button
@@ -316,20 +316,20 @@ Partial Class Form1
         Me.CheckBox_Win.Text = "Win ( # )"
         Me.CheckBox_Win.UseVisualStyleBackColor = True
         '
-        'Button_Settng
+        'Button_Setting
         '
-        Me.Button_Settng.Location = New System.Drawing.Point(7, 88)
-        Me.Button_Settng.Name = "Button_Settng"
-        Me.Button_Settng.Size = New System.Drawing.Size(75, 23)
-        Me.Button_Settng.TabIndex = 6
-        Me.Button_Settng.Text = "設定"
-        Me.Button_Settng.UseVisualStyleBackColor = True
+        Me.Button_Setting.Location = New System.Drawing.Point(7, 88)
+        Me.Button_Setting.Name = "Button_Setting"
+        Me.Button_Setting.Size = New System.Drawing.Size(75, 23)
+        Me.Button_Setting.TabIndex = 6
+        Me.Button_Setting.Text = "設定"
+        Me.Button_Setting.UseVisualStyleBackColor = True
         '
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.ComboBox1)
         Me.GroupBox1.Controls.Add(Me.Button_Delete)
-        Me.GroupBox1.Controls.Add(Me.Button_Settng)
+        Me.GroupBox1.Controls.Add(Me.Button_Setting)
         Me.GroupBox1.Controls.Add(Me.CheckBox_Ctrl)
         Me.GroupBox1.Controls.Add(Me.CheckBox_Win)
         Me.GroupBox1.Controls.Add(Me.CheckBox_Shift)
@@ -551,7 +551,7 @@ Partial Class Form1
     Friend WithEvents CheckBox_Shift As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox_Alt As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox_Win As System.Windows.Forms.CheckBox
-    Friend WithEvents Button_Settng As System.Windows.Forms.Button
+    Friend WithEvents Button_Setting As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Button_Delete As System.Windows.Forms.Button
     Friend WithEvents Label10 As System.Windows.Forms.Label

@@ -86,7 +86,7 @@ Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub Button_Settng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Settng.Click
+    Private Sub Button_Setting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Setting.Click
         Try
             ' lastLeftBox stays Nothing until some text box has lost focus, so until then the
             ' button does nothing.

@@ -79,7 +79,7 @@ Public Class Form1Tests
     Public Sub Set_PutsTickedModifiersAndKeyIntoTheBoxLastLeft()
         OpenForm()
         TickAndPick("Numpad8", "CheckBox_Ctrl", "CheckBox_Alt")
-        ClickAfterLeaving("TextBox3", "Button_Settng")
+        ClickAfterLeaving("TextBox3", "Button_Setting")
         Assert.Equal("^!Numpad8", Find(Of TextBox)("TextBox3").Text)
     End Sub
 
@@ -87,10 +87,10 @@ Public Class Form1Tests
     Public Sub Set_OrdersModifiersCtrlShiftAltWin_AndWithNoneGivesJustTheKey()
         OpenForm()
         TickAndPick("Numpad4", "CheckBox_Win", "CheckBox_Alt", "CheckBox_Shift", "CheckBox_Ctrl")
-        ClickAfterLeaving("TextBox2", "Button_Settng")
+        ClickAfterLeaving("TextBox2", "Button_Setting")
         Assert.Equal("^+!#Numpad4", Find(Of TextBox)("TextBox2").Text)
         TickAndPick("Numpad6")
-        ClickAfterLeaving("TextBox8", "Button_Settng")
+        ClickAfterLeaving("TextBox8", "Button_Setting")
         Assert.Equal("Numpad6", Find(Of TextBox)("TextBox8").Text)
     End Sub
 
@@ -100,7 +100,7 @@ Public Class Form1Tests
         OpenForm()
         Dim before = BoxTexts()
         TickAndPick("Numpad8", "CheckBox_Ctrl")
-        Find(Of Button)("Button_Settng").PerformClick()
+        Find(Of Button)("Button_Setting").PerformClick()
         Find(Of Button)("Button_Delete").PerformClick()
         Assert.Equal(before, BoxTexts())
     End Sub
