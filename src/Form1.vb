@@ -81,7 +81,7 @@ Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub Button_can_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Cancel.Click
+    Private Sub Button_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Cancel.Click
         'プログラムを終わる
         Me.Close()
     End Sub
