@@ -94,7 +94,7 @@ Public Class Form1
                 ' Modifiers always come first, in the fixed order ^ + ! #. For example, Ctrl and
                 ' Alt with Numpad8 gives "^!Numpad8", and with no box checked it gives just
                 ' "Numpad8".
-                lastLeftBox.Text = BooleanIsText() & ComboBox1.Text
+                lastLeftBox.Text = ModifierText() & ComboBox1.Text
             End If
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
@@ -123,7 +123,7 @@ Public Class Form1
     End Sub
 
     ''Checkの状態を成型する
-    Public Function BooleanIsText() As String
+    Public Function ModifierText() As String
         ' This stays Nothing when no box is checked, and & treats Nothing as an empty string.
         Dim strIniText As String = Nothing
         If CheckBox_Ctrl.Checked = True Then
